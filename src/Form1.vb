@@ -49,6 +49,8 @@ Public Class Form1
         Dim textBinding As New Binding("Text", _DtData, "TextColumn")
         textBinding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         checkBinding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+        ' Lets the grid's new row hand DBNull to the Boolean Checked property without throwing.
+        checkedChecybox.FormattingEnabled = True
 
         Me.UltraCheckEditor1.DataBindings.Add(checkBinding)
         Me.CheckBox1.DataBindings.Add(checkedChecybox)
