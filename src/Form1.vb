@@ -9,6 +9,7 @@ Public Class Form1
         ' Set only after binding, so the handlers skip EndCurrentEdit while BindData pushes the
         ' first row's values into the controls.
         _dataLoaded = True
+        Me.CheckStatus()
     End Sub
 
     Private Sub BuildData()
@@ -63,18 +64,21 @@ Public Class Form1
             ' Commits the pending edit on the current row, which the grid and the other editors
             ' share.
             Me.BindingContext(_DtData).EndCurrentEdit()
+            Me.CheckStatus()
         End If
     End Sub
 
     Private Sub UltraTextEditor1_ValueChanged(sender As Object, e As EventArgs) Handles UltraTextEditor1.ValueChanged
         If _dataLoaded Then
             Me.BindingContext(_DtData).EndCurrentEdit()
+            Me.CheckStatus()
         End If
     End Sub
 
     Private Sub CheckBox1_CheckStateChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckStateChanged
         If _dataLoaded Then
             Me.BindingContext(_DtData).EndCurrentEdit()
+            Me.CheckStatus()
         End If
         ' Runs outside the _dataLoaded guard, so it also runs while BindData sets the first value.
         Me.CheckStatus2()

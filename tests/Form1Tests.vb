@@ -13,6 +13,7 @@ Public Class Form1Tests
     Private ReadOnly _textEditor As UltraTextEditor
     Private ReadOnly _checkBox1 As CheckBox
     Private ReadOnly _table As DataTable
+    Private ReadOnly _label As Control
 
     Public Sub New()
         _form.Show()
@@ -21,6 +22,7 @@ Public Class Form1Tests
         _textEditor = CType(_form.Controls("UltraTextEditor1"), UltraTextEditor)
         _checkBox1 = CType(_form.Controls("CheckBox1"), CheckBox)
         _table = CType(_grid.DataSource, DataTable)
+        _label = _form.Controls("UltraLabel1")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -34,6 +36,7 @@ Public Class Form1Tests
         Assert.Equal(True, _checkEditor.CheckedValue)
         Assert.True(_checkBox1.Checked)
         Assert.Equal("True Value", _textEditor.Text)
+        Assert.Equal("Clean", _label.Text)
     End Sub
 
     <Fact>
@@ -50,6 +53,7 @@ Public Class Form1Tests
         Assert.Equal("True Value!", _table.Rows(0)("TextColumn"))
         Assert.Equal(DataRowState.Modified, _table.Rows(0).RowState)
         Assert.Equal("True Value!", _grid.Rows(0).Cells("TextColumn").Value)
+        Assert.Equal("Dirty", _label.Text)
     End Sub
 
     <Fact>
@@ -57,6 +61,7 @@ Public Class Form1Tests
         _checkEditor.CheckState = CheckState.Unchecked
         Assert.Equal(False, _table.Rows(0)("BitColumn"))
         Assert.Equal(DataRowState.Modified, _table.Rows(0).RowState)
+        Assert.Equal("Dirty", _label.Text)
     End Sub
 
     <Fact>
