@@ -69,6 +69,7 @@ Public Class Form1Tests
         _checkBox1.CheckState = CheckState.Unchecked
         _form.ValidateChildren()
         Assert.Equal(False, _table.Rows(0)("BitColumn"))
+        Assert.Equal("Dirty", _label.Text)
     End Sub
 
     <Fact>
