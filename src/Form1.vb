@@ -46,15 +46,15 @@ Public Class Form1
 
         Dim checkBinding As New Binding("CheckedValue", _DtData, "BitColumn")
         ' Keeps the default update mode, unlike the other two bindings.
-        Dim checkedChecybox As New Binding("Checked", _DtData, "BitColumn")
+        Dim checkBoxBinding As New Binding("Checked", _DtData, "BitColumn")
         Dim textBinding As New Binding("Text", _DtData, "TextColumn")
         textBinding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         checkBinding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         ' Lets the grid's new row hand DBNull to the Boolean Checked property without throwing.
-        checkedChecybox.FormattingEnabled = True
+        checkBoxBinding.FormattingEnabled = True
 
         Me.UltraCheckEditor1.DataBindings.Add(checkBinding)
-        Me.CheckBox1.DataBindings.Add(checkedChecybox)
+        Me.CheckBox1.DataBindings.Add(checkBoxBinding)
         Me.UltraTextEditor1.DataBindings.Add(textBinding)
 
     End Sub
